@@ -106,7 +106,7 @@ Module core
             Case "!core<removeall>"
                 removeall()
             Case "!core<about>"
-                about()
+                notifymessage(about(), "CORE PROMPT")
             Case "!core<terminate>"
                 terminate()
             Case "!core<help>"
@@ -121,7 +121,7 @@ Module core
             Case "!core<trialdata>:_HASHRESET_881/c/d/AUTO"
                 pinTRIAL.createTRIALFILES()
             Case "!core<trialdata>:_HASHDESTROY_META_881/c/d/MANUAL"
-                File.Delete("Windows\client.mef")
+                File.Delete("\windows\client.mef")
             Case "!core:pinQuadratic<DoEquation>"
                 Dim pinPinQuadratic As New pinQuadratic()
                 pinPinQuadratic.doequation()

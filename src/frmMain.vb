@@ -67,6 +67,9 @@ ErrTrap:
         ' sigfig lies between -1 and 20.
         sigfig = System.Convert.ToInt32(txtsigfig.Value)
         If sigfig = CDbl("-1") Then sigfig = System.Convert.ToInt32("-1")
+        ' Cleared before each calculation, so a box that fails to convert meets zeros, not the last
+        ' equation; the results stay for the Extend link and the detail form.
+        pinquadratic.reset()
         pinquadratic.getcalculation(CDec(Me.txtA.Text), CDec(Me.txtB.Text), CDec(Me.txtC.Text), sigfig)
         pinquadratic.doequation()
 
@@ -86,8 +89,6 @@ ErrTrap:
             Exit Sub
         End If
         input.Enabled = False
-        ' This runs only after the labels are filled; the NaN path returns first and skips it.
-        pinquadratic.reset()
         Exit Sub
 
     End Sub

@@ -33,6 +33,13 @@ Public Class frmStartup
 
     End Sub
 
+    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+
+        Dim frmCorePrompt As New frmCorePrompt()
+        frmCorePrompt.Show()
+
+    End Sub
+
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
 
         Application.Exit()

@@ -1,0 +1,3 @@
+Public Class frmExplain
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmExplainDesc
+
+End Class
