@@ -37,7 +37,7 @@ Public Class frmCheckDiscriminant
         Select Case rootsquared
             Case Is < "0"
                 lblsolution.Text = "There is no solution - It does not cross the X-Axis"
-            Case Is > "0"
+            Case Is >= "0"
                 lblsolution.Text = "There is a solution - It will cross the X-Axis"
         End Select
 
@@ -83,9 +83,10 @@ On Error GoTo L0
         '|                                  Error Handling Routine                                       |
         '-------------------------------------------------------------------------------------------------
 L0:     core.criticalmessage("Maths Error: The variables entered are incorrect, therefore the program cannot produce an answer.", "Equation Cannot Be Solved")
-        ' Both result labels are cleared so results from an earlier run are not left showing.
+        ' The result labels are cleared so results from an earlier run are not left showing.
         lblsolution.Text = ""
         lblStatus.Text = ""
+        lblTherefore.Text = ""
     End Sub
 
 
@@ -112,12 +113,12 @@ L0:     core.criticalmessage("Maths Error: The variables entered are incorrect, 
 
     Private Sub txtA_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtA.LostFocus
         On Error Resume Next
-        input.Enabled = True
+        input.Enabled = False
     End Sub
 
     Private Sub txtC_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtC.LostFocus
         On Error Resume Next
-        input.Enabled = True
+        input.Enabled = False
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -34,7 +34,7 @@ Public Class frmDetail
     ''' do not redraw these labels.
     ''' </summary>
     Private Sub frmDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        lblsubstitute.Text = "x = -" & CStr(beq) & "+-sqroot of [(" & CStr(beq) & "*" & CStr(beq) & ")-4*" & CStr(aeq) & CStr(ceq) & "]/2" & CStr(aeq)
+        lblsubstitute.Text = "x = -" & CStr(beq) & "+-sqroot of [(" & CStr(beq) & "*" & CStr(beq) & ")-4*" & CStr(aeq) & "*" & CStr(ceq) & "]/2*" & CStr(aeq)
         lblinsidebelow.Text = "x = -" & CStr(beq) & "+-sqroot of " & CStr(rootinside) & "/" & CStr(below)
         lblsolvedx1.Text = CStr(x1) & " = -" & CStr(beq) & "+sqroot of " & CStr(rootinside) & "/" & CStr(below)
         lblsolvedx2.Text = CStr(x2) & " = -" & CStr(beq) & "-sqroot of " & CStr(rootinside) & "/" & CStr(below)
@@ -84,9 +84,9 @@ Public Class frmDetail
 
     Private Sub mnuExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExport.Click
         If savefile.ShowDialog() <> DialogResult.OK Then Exit Sub
-        ' Only names ending in "f" get the math format, so "roots.cmf" is written as math and
+        ' Only names ending in ".cmf" get the math format, so "roots.cmf" is written as math and
         ' "roots.txt" or "roots.doc" as plain text.
-        If savefile.FileName.EndsWith("f") Then
+        If savefile.FileName.EndsWith(".cmf") Then
             exportcontentsascmf(savefile.FileName)
         Else
             exportcontentsastext(savefile.FileName)

@@ -57,9 +57,9 @@ ErrTrap:
 
     Private Sub cmdCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalc.Click
 
-        ' Conversion failures in the coefficient or figure boxes are skipped rather than raised,
-        ' so the remaining lines still run and update the labels.
-        On Error Resume Next
+        ' A non-numeric or empty coefficient makes CDec fail and jumps to ErrTrap, so no labels are
+        ' updated.
+        On Error GoTo ErrTrap
 
         Me.pbFormula.Enabled = True
         Dim sigfig As Integer
@@ -67,10 +67,13 @@ ErrTrap:
         ' sigfig lies between -1 and 20.
         sigfig = System.Convert.ToInt32(txtsigfig.Value)
         If sigfig = CDbl("-1") Then sigfig = System.Convert.ToInt32("-1")
-        ' Cleared before each calculation, so a box that fails to convert meets zeros, not the last
-        ' equation; the results stay for the Extend link and the detail form.
+        ' Cleared before each calculation rather than after it, so the results stay for the Extend
+        ' link and the detail form.
         pinquadratic.reset()
         pinquadratic.getcalculation(CDec(Me.txtA.Text), CDec(Me.txtB.Text), CDec(Me.txtC.Text), sigfig)
+        ' Math.Round takes 0 to 15 places, so 16 to 20 figures fail in doequation; that error is
+        ' skipped and the roots are shown unrounded.
+        On Error Resume Next
         pinquadratic.doequation()
 
         ' B is shown as typed after a minus sign, so entering -3 displays "--3".
@@ -90,6 +93,9 @@ ErrTrap:
         End If
         input.Enabled = False
         Exit Sub
+ErrTrap:
+        core.criticalmessage("You have not entered the correct variables for the quadratic equation.", "Incorrect Syntax")
+        Me.cmdExtend.Enabled = False
 
     End Sub
 
@@ -123,13 +129,13 @@ ErrTrap:
     Private Sub txtA_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtA.LostFocus
 
         On Error Resume Next
-        input.Enabled = True
+        input.Enabled = False
     End Sub
 
     Private Sub txtC_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtC.LostFocus
 
         On Error Resume Next
-        input.Enabled = True
+        input.Enabled = False
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

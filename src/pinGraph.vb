@@ -6,7 +6,8 @@ Public Class pinGraph
     ''' Replaces any earlier bitmap and drops what was drawn. Both sizes must be positive.
     ''' </summary>
     Function SetGraphSize(ByVal width As Integer, ByVal height As Integer)
-
+        ' The bitmap may still be shown by a caller of getgraph, so only the Graphics is released.
+        If graphic IsNot Nothing Then graphic.Dispose()
         graph = New Bitmap(width, height)
         graphic = Graphics.FromImage(graph)
     End Function

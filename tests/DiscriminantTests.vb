@@ -33,6 +33,11 @@ Public Class DiscriminantTests
     End Sub
 
     <Fact>
+    Public Sub ZeroDiscriminantHasASolution()
+        Assert.Equal("There is a solution - It will cross the X-Axis", Check("1", "2", "1").lblsolution.Text)
+    End Sub
+
+    <Fact>
     Public Sub EmptyBoxGivesTheErrorAndClearsBothLabels()
         Dim form As EasyQuadratic.frmCheckDiscriminant = Check("1", "-3", "2")
         Using dialogs As New Dialogs()

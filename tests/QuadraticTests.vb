@@ -37,6 +37,15 @@ Public Class QuadraticTests
     End Sub
 
     <Fact>
+    Public Sub NonNumericBoxGivesTheSyntaxError()
+        Using dialogs As New Dialogs()
+            Calculate("x", "-3", "2")
+
+            Assert.Equal({"Incorrect Syntax: You have not entered the correct variables for the quadratic equation."}, dialogs.Shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ExtendAndDetailedWorkingShowTheCalculatedRoots()
         Dim solve As EasyQuadratic.frmMain = Calculate("1", "-3", "2")
         Using dialogs As New Dialogs()
@@ -48,13 +57,14 @@ Public Class QuadraticTests
         ClickLink(solve.cmdMoreDetail)
         Dim detail As EasyQuadratic.frmDetail = OpenForm(Of EasyQuadratic.frmDetail)()
 
+        Assert.Equal("x = --3+-sqroot of [(-3*-3)-4*1*2]/2*1", detail.lblsubstitute.Text)
         Assert.Equal("x = --3+-sqroot of 1/2", detail.lblinsidebelow.Text)
         Assert.Equal("2 = --3+sqroot of 1/2", detail.lblsolvedx1.Text)
         Assert.Equal("1 = --3-sqroot of 1/2", detail.lblsolvedx2.Text)
     End Sub
 
     <Fact>
-    Public Sub ExportWritesTheMathFormatForNamesEndingInFAndTextOtherwise()
+    Public Sub ExportWritesTheMathFormatForCmfNamesAndTextOtherwise()
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         Directory.CreateDirectory(folder)
         Try
