@@ -20,10 +20,10 @@ Partial Class frmStartup
         Me.cmdQuit = New OpenNETCF.Windows.Forms.ButtonEx
         Me.pbMyCafLogo = New System.Windows.Forms.PictureBox
         Me.core = New System.Windows.Forms.ContextMenu
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem
+        Me.mnuCorePrompt = New System.Windows.Forms.MenuItem
+        Me.mnuTerminate = New System.Windows.Forms.MenuItem
         Me.cmdUpdate = New OpenNETCF.Windows.Forms.ButtonEx
-        Me.ButtonEx1 = New OpenNETCF.Windows.Forms.ButtonEx
+        Me.cmdCheckDiscriminant = New OpenNETCF.Windows.Forms.ButtonEx
         Me.cmdPlotGraph = New OpenNETCF.Windows.Forms.ButtonEx
         '
         'cmdSolve
@@ -58,16 +58,16 @@ Partial Class frmStartup
         '
         'core
         '
-        Me.core.MenuItems.Add(Me.MenuItem1)
-        Me.core.MenuItems.Add(Me.MenuItem2)
+        Me.core.MenuItems.Add(Me.mnuCorePrompt)
+        Me.core.MenuItems.Add(Me.mnuTerminate)
         '
-        'MenuItem1
+        'mnuCorePrompt
         '
-        Me.MenuItem1.Text = "Core Prompt"
+        Me.mnuCorePrompt.Text = "Core Prompt"
         '
-        'MenuItem2
+        'mnuTerminate
         '
-        Me.MenuItem2.Text = "Terminate Application"
+        Me.mnuTerminate.Text = "Terminate Application"
         '
         'cmdUpdate
         '
@@ -77,13 +77,13 @@ Partial Class frmStartup
         Me.cmdUpdate.Text = "Update"
         Me.cmdUpdate.TextAlign = OpenNETCF.Drawing.ContentAlignment.MiddleCenter
         '
-        'ButtonEx1
+        'cmdCheckDiscriminant
         '
-        Me.ButtonEx1.BackColor = System.Drawing.Color.PeachPuff
-        Me.ButtonEx1.Location = New System.Drawing.Point(8, 216)
-        Me.ButtonEx1.Size = New System.Drawing.Size(120, 32)
-        Me.ButtonEx1.Text = "Check Discriminant"
-        Me.ButtonEx1.TextAlign = OpenNETCF.Drawing.ContentAlignment.MiddleCenter
+        Me.cmdCheckDiscriminant.BackColor = System.Drawing.Color.PeachPuff
+        Me.cmdCheckDiscriminant.Location = New System.Drawing.Point(8, 216)
+        Me.cmdCheckDiscriminant.Size = New System.Drawing.Size(120, 32)
+        Me.cmdCheckDiscriminant.Text = "Check Discriminant"
+        Me.cmdCheckDiscriminant.TextAlign = OpenNETCF.Drawing.ContentAlignment.MiddleCenter
         '
         'cmdPlotGraph
         '
@@ -97,7 +97,7 @@ Partial Class frmStartup
         '
         Me.ClientSize = New System.Drawing.Size(240, 296)
         Me.Controls.Add(Me.cmdPlotGraph)
-        Me.Controls.Add(Me.ButtonEx1)
+        Me.Controls.Add(Me.cmdCheckDiscriminant)
         Me.Controls.Add(Me.cmdUpdate)
         Me.Controls.Add(Me.cmdQuit)
         Me.Controls.Add(Me.cmdAbout)
@@ -111,9 +111,9 @@ Partial Class frmStartup
     Friend WithEvents cmdAbout As OpenNETCF.Windows.Forms.ButtonEx
     Friend WithEvents cmdQuit As OpenNETCF.Windows.Forms.ButtonEx
     Friend WithEvents core As System.Windows.Forms.ContextMenu
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuCorePrompt As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuTerminate As System.Windows.Forms.MenuItem
     Friend WithEvents cmdUpdate As OpenNETCF.Windows.Forms.ButtonEx
-    Friend WithEvents ButtonEx1 As OpenNETCF.Windows.Forms.ButtonEx
+    Friend WithEvents cmdCheckDiscriminant As OpenNETCF.Windows.Forms.ButtonEx
     Friend WithEvents cmdPlotGraph As OpenNETCF.Windows.Forms.ButtonEx
 End Class

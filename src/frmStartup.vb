@@ -4,17 +4,14 @@
 ''' </summary>
 Public Class frmStartup
 
-    ''' <summary>
-    ''' Despite its name, this handles cmdSolve; ButtonEx1_Click_1 handles the discriminant button.
-    ''' </summary>
-    Private Sub ButtonEx1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSolve.Click
+    Private Sub cmdSolve_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSolve.Click
 
         Dim ofrm As frmMain = New frmMain
         ofrm.Show()
 
     End Sub
 
-    Private Sub ButtonEx2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAbout.Click
+    Private Sub cmdAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAbout.Click
 
         Dim oform As frmAbout = New frmAbout
         oform.Show()
@@ -29,18 +26,16 @@ Public Class frmStartup
 
     Private Sub core_Popup(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles core.Popup
 
-        Dim core As frmCorePrompt = New frmCorePrompt
-
     End Sub
 
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+    Private Sub mnuCorePrompt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCorePrompt.Click
 
         Dim frmCorePrompt As New frmCorePrompt()
         frmCorePrompt.Show()
 
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+    Private Sub mnuTerminate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTerminate.Click
 
         Application.Exit()
 
@@ -53,7 +48,7 @@ Public Class frmStartup
 
     End Sub
 
-    Private Sub ButtonEx1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEx1.Click
+    Private Sub cmdCheckDiscriminant_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCheckDiscriminant.Click
 
         Dim ofrm As frmCheckDiscriminant = New frmCheckDiscriminant
         ofrm.Show()

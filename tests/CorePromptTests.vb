@@ -5,7 +5,7 @@ Public Class CorePromptTests
     Private Shared Sub Run(ByVal command As String)
         Dim welcome As New EasyQuadratic.frmStartup()
         welcome.Show()
-        welcome.MenuItem1.PerformClick()
+        welcome.mnuCorePrompt.PerformClick()
         Dim prompt As EasyQuadratic.frmCorePrompt = OpenForm(Of EasyQuadratic.frmCorePrompt)()
         prompt.txtCommand.Text = command
         prompt.cmdRun.PerformClick()

@@ -7,7 +7,7 @@ Public Class WelcomeTests
         welcome.Show()
         welcome.cmdSolve.PerformClick()
         OpenForm(Of EasyQuadratic.frmMain)().cmdHelp.PerformClick()
-        welcome.ButtonEx1.PerformClick()
+        welcome.cmdCheckDiscriminant.PerformClick()
         OpenForm(Of EasyQuadratic.frmCheckDiscriminant)().cmdHelp.PerformClick()
         welcome.cmdPlotGraph.PerformClick()
         welcome.cmdUpdate.PerformClick()
