@@ -7,7 +7,7 @@ Partial Public Class frmUpdate
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         MyBase.Dispose(disposing)
     End Sub
-    Friend WithEvents WebBrowser1 As OpenNETCF.Windows.Forms.WebBrowser
+    Friend WithEvents wbUpdate As OpenNETCF.Windows.Forms.WebBrowser
     Friend WithEvents timUpdate As System.Windows.Forms.Timer
 
     'NOTE: The following procedure is required by the Windows Form Designer
@@ -16,17 +16,17 @@ Partial Public Class frmUpdate
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents cmdCheck As System.Windows.Forms.Button
+    Friend WithEvents lblStatus As System.Windows.Forms.Label
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
         Me.ListBox1 = New System.Windows.Forms.ListBox
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.Label3 = New System.Windows.Forms.Label
-        Me.Button2 = New System.Windows.Forms.Button
-        Me.WebBrowser1 = New OpenNETCF.Windows.Forms.WebBrowser
+        Me.cmdCheck = New System.Windows.Forms.Button
+        Me.lblStatus = New System.Windows.Forms.Label
+        Me.cmdClose = New System.Windows.Forms.Button
+        Me.wbUpdate = New OpenNETCF.Windows.Forms.WebBrowser
         Me.timUpdate = New System.Windows.Forms.Timer
         '
         'Label1
@@ -54,32 +54,32 @@ Partial Public Class frmUpdate
         Me.ListBox1.Location = New System.Drawing.Point(8, 72)
         Me.ListBox1.Size = New System.Drawing.Size(216, 114)
         '
-        'Button1
+        'cmdCheck
         '
-        Me.Button1.Location = New System.Drawing.Point(24, 192)
-        Me.Button1.Size = New System.Drawing.Size(176, 24)
-        Me.Button1.Text = "Check For Updates"
+        Me.cmdCheck.Location = New System.Drawing.Point(24, 192)
+        Me.cmdCheck.Size = New System.Drawing.Size(176, 24)
+        Me.cmdCheck.Text = "Check For Updates"
         '
-        'Label3
+        'lblStatus
         '
-        Me.Label3.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
-        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.Label3.Location = New System.Drawing.Point(8, 224)
-        Me.Label3.Size = New System.Drawing.Size(224, 24)
+        Me.lblStatus.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular)
+        Me.lblStatus.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.lblStatus.Location = New System.Drawing.Point(8, 224)
+        Me.lblStatus.Size = New System.Drawing.Size(224, 24)
         '
-        'Button2
+        'cmdClose
         '
-        Me.Button2.Location = New System.Drawing.Point(48, 256)
-        Me.Button2.Size = New System.Drawing.Size(128, 24)
-        Me.Button2.Text = "Close"
+        Me.cmdClose.Location = New System.Drawing.Point(48, 256)
+        Me.cmdClose.Size = New System.Drawing.Size(128, 24)
+        Me.cmdClose.Text = "Close"
         '
-        'WebBrowser1
+        'wbUpdate
         '
-        Me.WebBrowser1.Location = New System.Drawing.Point(16, 192)
-        Me.WebBrowser1.Size = New System.Drawing.Size(224, 23)
-        Me.WebBrowser1.Text = "WebBrowser1"
-        Me.WebBrowser1.Url = Nothing
-        Me.WebBrowser1.Visible = False
+        Me.wbUpdate.Location = New System.Drawing.Point(16, 192)
+        Me.wbUpdate.Size = New System.Drawing.Size(224, 23)
+        Me.wbUpdate.Text = "wbUpdate"
+        Me.wbUpdate.Url = Nothing
+        Me.wbUpdate.Visible = False
         '
         'timUpdate
         '
@@ -90,10 +90,10 @@ Partial Public Class frmUpdate
         '
         Me.BackColor = System.Drawing.Color.DarkSalmon
         Me.ClientSize = New System.Drawing.Size(240, 288)
-        Me.Controls.Add(Me.WebBrowser1)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.wbUpdate)
+        Me.Controls.Add(Me.cmdClose)
+        Me.Controls.Add(Me.lblStatus)
+        Me.Controls.Add(Me.cmdCheck)
         Me.Controls.Add(Me.ListBox1)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)

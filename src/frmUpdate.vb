@@ -8,8 +8,8 @@ Public Class frmUpdate
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        WebBrowser1.Navigate("http://www.bridetix.example/equ.htm")
+    Private Sub cmdCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCheck.Click
+        wbUpdate.Navigate("http://www.bridetix.example/equ.htm")
 
     End Sub
 
@@ -18,10 +18,10 @@ Public Class frmUpdate
     ''' label stays blank until a page loads.
     ''' </summary>
     Private Sub timUpdate_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timUpdate.Tick
-        Label3.Text = WebBrowser1.DocumentTitle
+        lblStatus.Text = wbUpdate.DocumentTitle
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         ' Hides rather than closes, so the form and its enabled timer stay alive.
         Me.Hide()
     End Sub

@@ -27,15 +27,15 @@ Public Class UpdateTests
         Try
             Dim update As New EasyQuadratic.frmUpdate()
             update.Show()
-            update.Button1.PerformClick()
+            update.cmdCheck.PerformClick()
             Dim deadline As Date = Date.Now.AddSeconds(10)
-            Do While update.Label3.Text = "" AndAlso Date.Now < deadline
+            Do While update.lblStatus.Text = "" AndAlso Date.Now < deadline
                 Application.DoEvents()
                 Threading.Thread.Sleep(20)
             Loop
 
             Assert.Equal("GET http://www.bridetix.example/equ.htm HTTP/1.1", asked)
-            Assert.Equal("EasyQuadratic 1.1 is out", update.Label3.Text)
+            Assert.Equal("EasyQuadratic 1.1 is out", update.lblStatus.Text)
         Finally
             Environment.SetEnvironmentVariable("http_proxy", Nothing)
             server.Stop()
