@@ -8,7 +8,7 @@ Public Class frmCheckDiscriminant
         EXPLAIN.Show()
     End Sub
 
-    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCheckDiscriminant_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblA.BackColor = Color.Tan
         lblB.BackColor = Me.BackColor
         lblC.BackColor = Me.BackColor
@@ -22,7 +22,7 @@ Public Class frmCheckDiscriminant
         MsgBox("X = " & quadratic.getX2, MsgBoxStyle.Information, "Extended Answer")
     End Sub
 
-    Private Sub cmdMoreDetail_LinkClicked(ByVal sender As Object, ByVal e As OpenNETCF.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles cmdShowAnswer.LinkClicked
+    Private Sub cmdShowAnswer_LinkClicked(ByVal sender As Object, ByVal e As OpenNETCF.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles cmdShowAnswer.LinkClicked
         lblTherefore.Show()
     End Sub
 
@@ -30,11 +30,11 @@ Public Class frmCheckDiscriminant
     ''' Returns nothing and is called only for the text it writes to lblsolution and lblStatus.
     ''' </summary>
     Function checkdiscriminant()
-        Dim rootsquared As String = quadratic.getroot
+        Dim root As String = quadratic.getroot
         ' Conversion of the root text to Integer throws on text that is not numeric, and that
-        ' error reaches the L0 handler in cmdCalc_Click.
-        Dim integer1 As Integer = CType(rootsquared, Integer)
-        Select Case rootsquared
+        ' error reaches the ErrTrap handler in cmdCalc_Click.
+        Dim wholeroot As Integer = CType(root, Integer)
+        Select Case root
             Case Is < "0"
                 lblsolution.Text = "There is no solution - It does not cross the X-Axis"
             Case Is >= "0"
@@ -43,30 +43,27 @@ Public Class frmCheckDiscriminant
 
         ' Factorisation is judged by an Integer round trip, e.g. "9" becomes 9 and back to "9"
         ' (factorisable), but "2.5" becomes 2 and "2" differs (use the equation).
-        Select Case rootsquared
-            Case Is <> CStr(integer1)
+        Select Case root
+            Case Is <> CStr(wholeroot)
                 lblStatus.Text = "Use Equation - Not suitable for factorization."
-            Case Is = rootsquared
+            Case Is = root
                 lblStatus.Text = "It is possible to work out the answer using factorization"
         End Select
     End Function
 
     Private Sub cmdCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCalc.Click
-' Empty or non-numeric coefficient text makes CDec fail and jumps to L0.
-On Error GoTo L0
+' Empty or non-numeric coefficient text makes CDec fail and jumps to ErrTrap.
+On Error GoTo ErrTrap
 
         cmdShowAnswer.Enabled = True
-        Dim SigfigsTint As Integer
+        Dim sigfig As Integer
         ' txtsigfig runs from -1 to 20 and starts at -1, so -1 is passed on unless the user
         ' changes it.
-        SigfigsTint = Convert.ToInt32(txtsigfig.Value)
-        If SigfigsTint = CDbl("-1") Then
-            SigfigsTint = (CType("-1", Integer))
-        End If
+        sigfig = Convert.ToInt32(txtsigfig.Value)
 
         'Calculate quadratic equation
 
-        quadratic.getcalculation(CDec(txtA.Text), CDec(txtB.Text), CDec(txtC.Text), SigfigsTint)
+        quadratic.getcalculation(CDec(txtA.Text), CDec(txtB.Text), CDec(txtC.Text), sigfig)
         quadratic.doequation()
         lblTherefore.Text = "Therefore, X = " & quadratic.getX1 & " or X = " & quadratic.getX2
 
@@ -82,7 +79,7 @@ On Error GoTo L0
         '-------------------------------------------------------------------------------------------------
         '|                                  Error Handling Routine                                       |
         '-------------------------------------------------------------------------------------------------
-L0:     core.criticalmessage("Maths Error: The variables entered are incorrect, therefore the program cannot produce an answer.", "Equation Cannot Be Solved")
+ErrTrap: core.criticalmessage("Maths Error: The variables entered are incorrect, therefore the program cannot produce an answer.", "Equation Cannot Be Solved")
         ' The result labels are cleared so results from an earlier run are not left showing.
         lblsolution.Text = ""
         lblStatus.Text = ""
@@ -122,8 +119,8 @@ L0:     core.criticalmessage("Maths Error: The variables entered are incorrect, 
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim corepromper As New frmCorePrompt
-        corepromper.Show()
+        Dim coreprompt As New frmCorePrompt
+        coreprompt.Show()
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -66,7 +66,6 @@ ErrTrap:
         ' The designer sets txtsigfig's minimum and starting value to -1 and its maximum to 20, so
         ' sigfig lies between -1 and 20.
         sigfig = System.Convert.ToInt32(txtsigfig.Value)
-        If sigfig = CDbl("-1") Then sigfig = System.Convert.ToInt32("-1")
         ' Cleared before each calculation rather than after it, so the results stay for the Extend
         ' link and the detail form.
         pinquadratic.reset()
