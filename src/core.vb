@@ -123,11 +123,11 @@ Module core
             Case "!core<trialdata>:_HASHDESTROY_META_881/c/d/MANUAL"
                 File.Delete("\windows\client.mef")
             Case "!core:pinQuadratic<DoEquation>"
-                Dim pinPinQuadratic As New pinQuadratic()
-                pinPinQuadratic.doequation()
+                Dim quadratic As New pinQuadratic()
+                quadratic.doequation()
             Case "!core:pinquadratic<GUI>"
-                Dim pinPinQuadratic As New pinQuadratic()
-                pinPinQuadratic.dogui()
+                Dim quadratic As New pinQuadratic()
+                quadratic.dogui()
                 'END PLUGINS
             Case Else
                 criticalmessage("Incorrect Command", "CORE PROMPT")
