@@ -4,8 +4,8 @@ Public Class frmCheckDiscriminant
     Private allownotify As Boolean = True
 
     Private Sub cmdHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim EXPLAIN As New frmExplain
-        EXPLAIN.Show()
+        Dim explain As New frmExplain
+        explain.Show()
     End Sub
 
     Private Sub frmCheckDiscriminant_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -34,10 +34,10 @@ Public Class frmDetail
     ''' do not redraw these labels.
     ''' </summary>
     Private Sub frmDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        lblsubstitute.Text = "x = -" & CStr(beq) & "+-sqroot of [(" & CStr(beq) & "*" & CStr(beq) & ")-4*" & CStr(aeq) & "*" & CStr(ceq) & "]/2*" & CStr(aeq)
-        lblinsidebelow.Text = "x = -" & CStr(beq) & "+-sqroot of " & CStr(rootinside) & "/" & CStr(below)
-        lblsolvedx1.Text = CStr(x1) & " = -" & CStr(beq) & "+sqroot of " & CStr(rootinside) & "/" & CStr(below)
-        lblsolvedx2.Text = CStr(x2) & " = -" & CStr(beq) & "-sqroot of " & CStr(rootinside) & "/" & CStr(below)
+        lblsubstitute.Text = "x = -" & beq & "+-sqroot of [(" & beq & "*" & beq & ")-4*" & aeq & "*" & ceq & "]/2*" & aeq
+        lblinsidebelow.Text = "x = -" & beq & "+-sqroot of " & rootinside & "/" & below
+        lblsolvedx1.Text = x1 & " = -" & beq & "+sqroot of " & rootinside & "/" & below
+        lblsolvedx2.Text = x2 & " = -" & beq & "-sqroot of " & rootinside & "/" & below
 
     End Sub
 
@@ -60,7 +60,7 @@ Public Class frmDetail
         fileio.WriteLine(lblinsidebelow.Text)
         fileio.WriteLine(lblsolvedx1.Text)
         fileio.WriteLine(lblsolvedx2.Text)
-        fileio.WriteLine("File Written:" & CStr(Date.Now))
+        fileio.WriteLine("File Written:" & Date.Now)
         fileio.Close()
 
 
